@@ -1,0 +1,156 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton10 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton14 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton13 As System.Windows.Forms.RadioButton
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox15 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox17 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs)
+        RGB()
+    End Sub
+
+    Public Sub ring()
+
+        Dim X, Y As Integer
+        Dim gr As Graphics
+        Dim i As Integer
+        Dim p As Pen
+        Dim vec As Integer
+        Dim vecY As Integer
+
+        ' The centre sits at (75, 75), the middle of the 150x150 bitmap, and every arc, line and
+        ' marker is placed relative to it.
+        X = 75
+        Y = 75
+        vec = 2
+        vecY = 2
+
+        ' The wheel's bounding box starts at (2, 2) and is 146 wide. With a 4-pixel pen, half the
+        ' stroke falls outside the box, so the ring reaches exactly from 0 to 150 and is not
+        ' clipped.
+        i = 146 ' ด้าน-2
+        Dim bm As Bitmap
+        bm = New Bitmap(150, 150)
+        gr = Graphics.FromImage(bm)
+
+        ' GDI+ measures arc angles clockwise from the positive x axis. The seven sweeps add up to
+        ' 30 + 5×60 + 30 = 360, and red is split into two pieces so that it is centred on 0°.
+        gr.DrawArc(New Pen(Color.Red, 4), 2, 2, i, i, 0, 30)
+        gr.DrawArc(New Pen(Color.Magenta, 4), 2, 2, i, i, 30, 60)
+        gr.DrawArc(New Pen(Color.Blue, 4), 2, 2, i, i, 90, 60)
+        gr.DrawArc(New Pen(Color.Cyan, 4), 2, 2, i, i, 150, 60)
+        gr.DrawArc(New Pen(Color.Green, 4), 2, 2, i, i, 210, 60)
+        gr.DrawArc(New Pen(Color.Yellow, 4), 2, 2, i, i, 270, 60)
+        gr.DrawArc(New Pen(Color.Red, 4), 2, 2, i, i, 330, 30)
+
+        p = New Pen(Color.Gray, 2)
+        p.DashStyle = Drawing2D.DashStyle.Dash
+
+        ' The dashed line runs from the right edge to the centre and marks the 0° direction.
+        gr.DrawLine(p, X + X, Y, X, Y)
+        ' An H1 of exactly 360 draws a grey disc of radius 10 at the centre instead of a needle.
+        If H1 = 360 Then
+            gr.FillEllipse(Brushes.Gray, X - 10, Y - 10, 20, 20)
+
+        Else
+            ' CInt rounds halves to the nearest even number. For H1 = 60, vec = CInt(37.5) = 38
+            ' and vecY = CInt(64.95) = 65.
+            vec = CInt(75 * Math.Cos((Math.PI * H1) / 180))
+            vecY = CInt(75 * Math.Sin((Math.PI * H1) / 180))
+            ' Screen Y grows downward, so subtracting vecY turns the needle counter-clockwise as
+            ' H1 increases. For example, H1 = 90 gives the end point (75, 0). The needle is 75
+            ' long, so it reaches the bitmap edge, past the ring.
+            gr.DrawLine(New Pen(Color.Black, 4), X + vec, Y - vecY, X, Y)
+
+        End If
+
+        PictureBox10.Image = bm
+    End Sub
+End Class
