@@ -96,6 +96,43 @@ Partial Public Class Form1
         RGB()
     End Sub
 
+    ' A drag of a bar: the bar takes the new value and the colour is shown again. The value that
+    ' the bar then holds is handed back, so that the drag leaves it there.
+    Private Sub Bar_Scroll(sender As Object, e As ScrollEventArgs) Handles VScrollBar1.Scroll, VScrollBar2.Scroll, VScrollBar3.Scroll
+        sender.Value = e.NewValue
+        If RadioButton1.Checked Then link(sender)
+        RGB()
+        e.NewValue = sender.Value
+    End Sub
+
+    ' Moves the other bars of the linked set (スクロールバーの連動の設定) to the dragged bar's value.
+    Private Sub link(bar As VScrollBar)
+        Dim linked() As VScrollBar = {}
+        If RadioButton14.Checked Then linked = {VScrollBar1, VScrollBar2, VScrollBar3}
+        If RadioButton11.Checked Then linked = {VScrollBar1, VScrollBar2}
+        If RadioButton12.Checked Then linked = {VScrollBar2, VScrollBar3}
+        If RadioButton13.Checked Then linked = {VScrollBar1, VScrollBar3}
+        If Array.IndexOf(linked, bar) >= 0 Then
+            For Each other As VScrollBar In linked
+                other.Value = bar.Value
+            Next
+        End If
+    End Sub
+
+    ' Each button sets the channels that its caption names (All, R, G or B) to the value after ＝.
+    Private Sub Buttons_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click, Button10.Click, Button11.Click, Button12.Click
+        If RadioButton1.Checked = False Then Exit Sub
+        Dim caption() As String = sender.Text.Split("＝"c)
+        If caption(0) = "All" Or caption(0) = "R" Then VScrollBar1.Value = 255 - caption(1)
+        If caption(0) = "All" Or caption(0) = "G" Then VScrollBar2.Value = 255 - caption(1)
+        If caption(0) = "All" Or caption(0) = "B" Then VScrollBar3.Value = 255 - caption(1)
+        RGB()
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
+        RGB()
+    End Sub
+
     Public Sub ring()
 
         Dim X, Y As Integer
