@@ -73,7 +73,7 @@ Partial Public Class Form1
             Case 240 To 300
                 tmp = 255 * (H1 - 240) / 60
                 PictureBox8.BackColor = Color.FromArgb(tmp, 0, 255)
-            Case 300 To 330
+            Case 300 To 359
                 tmp = 255 * (H1 - 300) / 60
                 PictureBox8.BackColor = Color.FromArgb(255, 0, 255 - tmp)
             Case Else
@@ -108,7 +108,7 @@ Partial Public Class Form1
             Case 240 To 300
                 tmp = 255 * (H2 - 240) / 60
                 PictureBox9.BackColor = Color.FromArgb(tmp, 0, 255)
-            Case 300 To 330
+            Case 300 To 359
                 tmp = 255 * (H2 - 300) / 60
                 PictureBox9.BackColor = Color.FromArgb(255, 0, 255 - tmp)
             Case Else
@@ -491,52 +491,33 @@ Partial Public Class Form1
                 Case 0 To 60
                     R = s2
                     B = n
-                    s1 = ((H1 / 60) * 255 * (Sn / 100)) + n
+                    s1 = ((H1 / 60) * (s2 - n)) + n
                     G = s1
-                    ' Capping at s2 keeps the middle channel from exceeding the largest.
-                    If s1 > s2 Then
-                        G = s2
-                    End If
                 Case 60 To 120
                     G = s2
                     B = n
-                    s1 = ((120 - H1) / 60) * 255 * (Sn / 100) + n
+                    s1 = ((120 - H1) / 60) * (s2 - n) + n
                     R = s1
-                    If s1 > s2 Then
-                        R = s2
-                    End If
                 Case 120 To 180
                     G = s2
                     R = n
-                    s1 = ((H1 - 120) / 60) * 255 * (Sn / 100) + n
+                    s1 = ((H1 - 120) / 60) * (s2 - n) + n
                     B = s1
-                    If s1 > s2 Then
-                        B = s2
-                    End If
                 Case 180 To 240
                     B = s2
                     R = n
-                    s1 = ((240 - H1) / 60) * 255 * (Sn / 100) + n
+                    s1 = ((240 - H1) / 60) * (s2 - n) + n
                     G = s1
-                    If s1 > s2 Then
-                        G = s2
-                    End If
                 Case 240 To 300
                     B = s2
                     G = n
-                    s1 = ((H1 - 240) / 60) * 255 * (Sn / 100) + n
+                    s1 = ((H1 - 240) / 60) * (s2 - n) + n
                     R = s1
-                    If s1 > s2 Then
-                        R = s2
-                    End If
                 Case 300 To 360
                     R = s2
                     G = n
-                    s1 = ((360 - H1) / 60) * 255 * (Sn / 100) + n
+                    s1 = ((360 - H1) / 60) * (s2 - n) + n
                     B = s1
-                    If s1 > s2 Then
-                        B = s2
-                    End If
             End Select
         End If
         VScrollBar1.Value = 255 - R

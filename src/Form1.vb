@@ -96,13 +96,58 @@ Partial Public Class Form1
         RGB()
     End Sub
 
-    ' A drag of a bar: the bar takes the new value and the colour is shown again. The value that
+    ' A drag of a bar: the bar takes the new value and the colour is made again. The value that
     ' the bar then holds is handed back, so that the drag leaves it there.
-    Private Sub Bar_Scroll(sender As Object, e As ScrollEventArgs) Handles VScrollBar1.Scroll, VScrollBar2.Scroll, VScrollBar3.Scroll
+    Private Sub Bar_Scroll(sender As Object, e As ScrollEventArgs) Handles VScrollBar1.Scroll, VScrollBar2.Scroll, VScrollBar3.Scroll, VScrollBar4.Scroll, VScrollBar5.Scroll, VScrollBar6.Scroll, VScrollBar7.Scroll, VScrollBar8.Scroll, VScrollBar9.Scroll, VScrollBar10.Scroll, VScrollBar11.Scroll, VScrollBar12.Scroll, VScrollBar13.Scroll, VScrollBar14.Scroll, VScrollBar15.Scroll, VScrollBar16.Scroll, VScrollBar17.Scroll, VScrollBar18.Scroll
         sender.Value = e.NewValue
-        If RadioButton1.Checked Then link(sender)
-        RGB()
+        make(sender)
         e.NewValue = sender.Value
+    End Sub
+
+    Private Sub TrackBar_Scroll(sender As Object, e As EventArgs) Handles TrackBar1.Scroll, TrackBar2.Scroll
+        make(sender)
+    End Sub
+
+    ' Makes the colour through the chosen mode's method when one of its bars (a bar's top is 100)
+    ' or, outside RGB, the H1 bar is dragged. Every other bar is for reference: it only shows the
+    ' current colour's value again.
+    Private Sub make(bar As Object)
+        Vx = 100 - VScrollBar4.Value
+        Sx = 100 - VScrollBar5.Value
+        Vd = 100 - VScrollBar6.Value
+        Sd = 100 - VScrollBar7.Value
+        Vn = 100 - VScrollBar8.Value
+        Sn = 100 - VScrollBar9.Value
+        L = 100 - VScrollBar10.Value
+        SL = 100 - VScrollBar11.Value
+        H1 = TrackBar1.Value
+        If RadioButton1.Checked And (bar Is VScrollBar1 Or bar Is VScrollBar2 Or bar Is VScrollBar3) Then
+            link(bar)
+        ElseIf RadioButton2.Checked And (bar Is VScrollBar4 Or bar Is VScrollBar5 Or bar Is TrackBar1) Then
+            HSVx()
+        ElseIf RadioButton3.Checked And (bar Is VScrollBar6 Or bar Is VScrollBar7 Or bar Is TrackBar1) Then
+            HSVd()
+        ElseIf RadioButton4.Checked And (bar Is VScrollBar8 Or bar Is VScrollBar9 Or bar Is TrackBar1) Then
+            HSVn()
+        ElseIf RadioButton5.Checked And (bar Is VScrollBar10 Or bar Is VScrollBar11 Or bar Is TrackBar1) Then
+            HSL()
+        Else
+            VScrollBar1.Value = 255 - R
+            VScrollBar2.Value = 255 - G
+            VScrollBar3.Value = 255 - B
+        End If
+        RGB()
+    End Sub
+
+    ' The lines over the chosen mode's bars turn red (Label81); Label80, over the H1 bar, is red in
+    ' every mode but RGB. The other lines keep their designed colour.
+    Private Sub Mode_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged, RadioButton3.CheckedChanged, RadioButton4.CheckedChanged, RadioButton5.CheckedChanged, RadioButton6.CheckedChanged, RadioButton7.CheckedChanged, RadioButton8.CheckedChanged, RadioButton9.CheckedChanged
+        Dim modes() As RadioButton = {RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9}
+        Dim lines() As Label = {Label71, Label72, Label73, Label74, Label75, Label76, Label77, Label78, Label79}
+        For k As Integer = 0 To 8
+            lines(k).ForeColor = If(modes(k).Checked, Color.Red, Color.Empty)
+        Next
+        Label80.ForeColor = If(RadioButton1.Checked, Color.Empty, Color.Red)
     End Sub
 
     ' Moves the other bars of the linked set (スクロールバーの連動の設定) to the dragged bar's value.

@@ -18,6 +18,24 @@ Public Class Form1Tests
             Invoke(bar, {New ScrollEventArgs(ScrollEventType.ThumbTrack, bar.Value, value)})
     End Sub
 
+    ' Moves a track bar and raises its Scroll, as a user's drag does.
+    Private Shared Sub Slide(track As TrackBar, value As Integer)
+        track.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).
+            Invoke(track, {EventArgs.Empty})
+    End Sub
+
+    ' Chooses a mode, puts its second bar (a bar's top is 100) and H1 in place, then drags its
+    ' first bar as a user does.
+    Private Function Make(mode As RadioButton, first As VScrollBar, firstValue As Integer,
+                          second As VScrollBar, secondValue As Integer, hue As Integer) As String
+        mode.Checked = True
+        second.Value = 100 - secondValue
+        form.TrackBar1.Value = hue
+        Drag(first, 100 - firstValue)
+        Return Colour()
+    End Function
+
     Private Shared Function Texts(ParamArray labels() As Label) As String
         Return String.Join(" ", Array.ConvertAll(labels, Function(shown) shown.Text))
     End Function
@@ -86,5 +104,54 @@ Public Class Form1Tests
         form.RadioButton2.Checked = True
         form.Button3.PerformClick()
         Assert.Equal("0 0 0", Colour())
+    End Sub
+
+    <Fact>
+    Public Sub ModesMakeTheColourFromTheirBars()
+        Assert.Equal("255 128 0", Make(form.RadioButton2, form.VScrollBar4, 100, form.VScrollBar5, 100, 30))
+        Assert.Equal("178 128 76", Make(form.RadioButton3, form.VScrollBar6, 50, form.VScrollBar7, 40, 30))
+        Assert.Equal("255 192 128", Make(form.RadioButton5, form.VScrollBar10, 75, form.VScrollBar11, 100, 30))
+        Slide(form.TrackBar1, 90)
+        Assert.Equal("192 255 128", Colour())
+    End Sub
+
+    <Fact>
+    Public Sub HSVMinKeepsTheHueOfTheBar()
+        Assert.Equal("153 102 51", Make(form.RadioButton4, form.VScrollBar8, 20, form.VScrollBar9, 50, 30))
+        Assert.Equal("30", form.Label7.Text)
+        Drag(form.VScrollBar9, 50)
+        Assert.Equal("153 102 51", Colour())
+    End Sub
+
+    <Fact>
+    Public Sub ChosenModesLinesAreRed()
+        Assert.Equal(Color.Red, form.Label71.ForeColor)
+        Assert.NotEqual(Color.Red, form.Label80.ForeColor)
+        form.RadioButton7.Checked = True
+        Assert.Equal(Color.Red, form.Label77.ForeColor)
+        Assert.Equal(Color.Red, form.Label80.ForeColor)
+        Assert.Equal(form.Label72.ForeColor, form.Label71.ForeColor)
+    End Sub
+
+    <Fact>
+    Public Sub ReferenceBarsShowTheColourAgain()
+        form.Button5.PerformClick()
+        Slide(form.TrackBar1, 200)
+        Assert.Equal(0, form.TrackBar1.Value)
+        form.RadioButton2.Checked = True
+        Drag(form.VScrollBar1, 0)
+        Drag(form.VScrollBar14, 0)
+        Slide(form.TrackBar2, 100)
+        Assert.Equal("128 0 0", Colour())
+        Assert.Equal({127, 85, 0}, {form.VScrollBar1.Value, form.VScrollBar14.Value, form.TrackBar2.Value})
+    End Sub
+
+    <Fact>
+    Public Sub HuesUpTo359HaveAHueSwatch()
+        form.Button6.PerformClick()
+        Drag(form.VScrollBar3, 170)
+        Assert.Equal("340", form.Label7.Text)
+        Assert.Equal(Color.FromArgb(255, 0, 85), form.PictureBox8.BackColor)
+        Assert.NotEqual(Color.FromArgb(128, 128, 128), form.PictureBox9.BackColor)
     End Sub
 End Class
