@@ -581,5 +581,121 @@ Partial Public Class Form1
         VScrollBar3.Value = 255 - B
     End Sub
 
+    ''' <summary>
+    ''' Rebuilds from H1, I and SI. m is the mean of the three channels and low the smallest, so
+    ''' that SI = 1 - low / m as toHSI computes it. The three add up to 3m, which with the middle
+    ''' channel at H1's place f gives the largest as (3m - (2 - f) * low) / (1 + f). I=40, SI=50,
+    ''' H1=30 gives 153, 102, 51.
+    ''' </summary>
+    Public Sub HSI()
+
+        Dim m As Double
+        Dim low As Double
+        m = 255 * I / 100
+        low = m * (100 - SI) / 100
+
+        If SI = 0 Then
+            place(m, m)
+        Else
+            place((3 * m - (2 - part()) * low) / (1 + part()), low)
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Rebuilds from H1, Vx and Sd: the largest channel is Vx percent of 255 and the smallest is Sd
+    ''' percent of 255 below it. Vx=80, Sd=40, H1=30 gives 204, 153, 102.
+    ''' </summary>
+    Public Sub HSdVx()
+        place(255 * Vx / 100, 255 * (Vx - Sd) / 100)
+    End Sub
+
+
+    ''' <summary>
+    ''' Rebuilds from H1, Vn and Sd: the smallest channel is Vn percent of 255 and the largest is Sd
+    ''' percent of 255 above it. Vn=20, Sd=40, H1=30 gives 153, 102, 51.
+    ''' </summary>
+    Public Sub HSdVn()
+        place(255 * (Vn + Sd) / 100, 255 * Vn / 100)
+    End Sub
+
+
+    ''' <summary>
+    ''' Rebuilds from H1, L and Sd, with L = (largest + smallest) / 2 and Sd = largest - smallest.
+    ''' L=60, Sd=40, H1=30 gives 204, 153, 102.
+    ''' </summary>
+    Public Sub HSdL()
+        place(255 * (2 * L + Sd) / 200, 255 * (2 * L - Sd) / 200)
+    End Sub
+
+
+    ''' <summary>
+    ''' H1's place in its 60-degree range, from 0 where the middle channel equals the smallest to 1
+    ''' where it equals the largest, as in HSVx.
+    ''' </summary>
+    Public Function part() As Double
+        Select Case H1
+            Case 0 To 60
+                Return H1 / 60
+            Case 60 To 120
+                Return (120 - H1) / 60
+            Case 120 To 180
+                Return (H1 - 120) / 60
+            Case 180 To 240
+                Return (240 - H1) / 60
+            Case 240 To 300
+                Return (H1 - 240) / 60
+            Case Else
+                Return (360 - H1) / 60
+        End Select
+    End Function
+
+
+    ''' <summary>
+    ''' Sets the colour from its largest and smallest channels, with the middle one at H1's place
+    ''' between them. A smallest below 0 or a largest above 255 has no RGB colour, so mid grey 128
+    ''' is shown instead, as in HSVd.
+    ''' </summary>
+    Public Sub place(high As Double, low As Double)
+
+        Dim middle As Double
+        middle = part() * (high - low) + low
+
+        If low < 0 Or high > 255 Then
+            high = 128
+            middle = 128
+            low = 128
+        End If
+        Select Case H1
+            Case 0 To 60
+                R = high
+                G = middle
+                B = low
+            Case 60 To 120
+                G = high
+                R = middle
+                B = low
+            Case 120 To 180
+                G = high
+                B = middle
+                R = low
+            Case 180 To 240
+                B = high
+                G = middle
+                R = low
+            Case 240 To 300
+                B = high
+                R = middle
+                G = low
+            Case 300 To 360
+                R = high
+                B = middle
+                G = low
+        End Select
+        VScrollBar1.Value = 255 - R
+        VScrollBar2.Value = 255 - G
+        VScrollBar3.Value = 255 - B
+    End Sub
+
 
 End Class

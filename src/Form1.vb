@@ -120,6 +120,8 @@ Partial Public Class Form1
         Sn = 100 - VScrollBar9.Value
         L = 100 - VScrollBar10.Value
         SL = 100 - VScrollBar11.Value
+        I = 100 - VScrollBar12.Value
+        SI = 100 - VScrollBar13.Value
         H1 = TrackBar1.Value
         If RadioButton1.Checked And (bar Is VScrollBar1 Or bar Is VScrollBar2 Or bar Is VScrollBar3) Then
             link(bar)
@@ -131,6 +133,14 @@ Partial Public Class Form1
             HSVn()
         ElseIf RadioButton5.Checked And (bar Is VScrollBar10 Or bar Is VScrollBar11 Or bar Is TrackBar1) Then
             HSL()
+        ElseIf RadioButton6.Checked And (bar Is VScrollBar12 Or bar Is VScrollBar13 Or bar Is TrackBar1) Then
+            HSI()
+        ElseIf RadioButton7.Checked And (bar Is VScrollBar4 Or bar Is VScrollBar7 Or bar Is TrackBar1) Then
+            HSdVx()
+        ElseIf RadioButton8.Checked And (bar Is VScrollBar8 Or bar Is VScrollBar7 Or bar Is TrackBar1) Then
+            HSdVn()
+        ElseIf RadioButton9.Checked And (bar Is VScrollBar10 Or bar Is VScrollBar7 Or bar Is TrackBar1) Then
+            HSdL()
         Else
             VScrollBar1.Value = 255 - R
             VScrollBar2.Value = 255 - G

@@ -107,12 +107,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub ModesMakeTheColourFromTheirBars()
+    Public Sub HSVMaxMakesTheColourFromItsBarsAndH1()
         Assert.Equal("255 128 0", Make(form.RadioButton2, form.VScrollBar4, 100, form.VScrollBar5, 100, 30))
+        Slide(form.TrackBar1, 200)
+        Assert.Equal("0 170 255", Colour())
+    End Sub
+
+    <Fact>
+    Public Sub HSVMedMakesTheColour()
         Assert.Equal("178 128 76", Make(form.RadioButton3, form.VScrollBar6, 50, form.VScrollBar7, 40, 30))
+    End Sub
+
+    <Fact>
+    Public Sub HSLMakesTheColour()
         Assert.Equal("255 192 128", Make(form.RadioButton5, form.VScrollBar10, 75, form.VScrollBar11, 100, 30))
-        Slide(form.TrackBar1, 90)
-        Assert.Equal("192 255 128", Colour())
     End Sub
 
     <Fact>
@@ -153,5 +161,34 @@ Public Class Form1Tests
         Assert.Equal("340", form.Label7.Text)
         Assert.Equal(Color.FromArgb(255, 0, 85), form.PictureBox8.BackColor)
         Assert.NotEqual(Color.FromArgb(128, 128, 128), form.PictureBox9.BackColor)
+    End Sub
+
+    <Fact>
+    Public Sub HSIMakesTheColourThatReadsBack()
+        Assert.Equal("153 102 51", Make(form.RadioButton6, form.VScrollBar12, 40, form.VScrollBar13, 50, 30))
+        Assert.Equal("40 50 30", Texts(form.Label19, form.Label20, form.Label7))
+    End Sub
+
+    <Fact>
+    Public Sub HSdVMaxMakesTheColourThatReadsBack()
+        Assert.Equal("204 153 102", Make(form.RadioButton7, form.VScrollBar4, 80, form.VScrollBar7, 40, 30))
+        Assert.Equal("80 40 30", Texts(form.Label11, form.Label14, form.Label7))
+    End Sub
+
+    <Fact>
+    Public Sub HSdVMinMakesTheColourThatReadsBack()
+        Assert.Equal("153 102 51", Make(form.RadioButton8, form.VScrollBar8, 20, form.VScrollBar7, 40, 30))
+        Assert.Equal("20 40 30", Texts(form.Label15, form.Label14, form.Label7))
+    End Sub
+
+    <Fact>
+    Public Sub HSdLMakesTheColourThatReadsBack()
+        Assert.Equal("204 153 102", Make(form.RadioButton9, form.VScrollBar10, 60, form.VScrollBar7, 40, 30))
+        Assert.Equal("60 40 30", Texts(form.Label17, form.Label14, form.Label7))
+    End Sub
+
+    <Fact>
+    Public Sub ValuesWithNoColourGiveMidGrey()
+        Assert.Equal("128 128 128", Make(form.RadioButton7, form.VScrollBar4, 20, form.VScrollBar7, 40, 30))
     End Sub
 End Class
