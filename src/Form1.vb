@@ -188,6 +188,26 @@ Partial Public Class Form1
         RGB()
     End Sub
 
+    ' 色名を取得: shows the current colour's name of each kind in place of its caption. The web name
+    ' is that of a known colour, not a system colour, with the same value, and blank when none has.
+    Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        Dim colour As Color = Color.FromArgb(R, G, B)
+        Label93.Text = ColorTranslator.ToHtml(colour)
+        Label94.Text = ColorTranslator.ToOle(colour)
+        Label95.Text = ColorTranslator.ToWin32(colour)
+        Label96.Text = colour.Name
+        Label97.Text = ""
+        For Each known As KnownColor In [Enum].GetValues(GetType(KnownColor))
+            Dim named As Color = Color.FromKnownColor(known)
+            If Not named.IsSystemColor And named.ToArgb() = colour.ToArgb() Then
+                Label97.Text = named.Name
+                Exit For
+            End If
+        Next
+        Label98.Text = colour.ToString()
+        Label99.Text = colour.Name.Substring(2)
+    End Sub
+
     Public Sub ring()
 
         Dim X, Y As Integer

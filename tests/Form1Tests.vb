@@ -191,4 +191,21 @@ Public Class Form1Tests
     Public Sub ValuesWithNoColourGiveMidGrey()
         Assert.Equal("128 128 128", Make(form.RadioButton7, form.VScrollBar4, 20, form.VScrollBar7, 40, 30))
     End Sub
+
+    <Fact>
+    Public Sub ColourNamesOfRedIncludeItsWebName()
+        form.Button6.PerformClick()
+        form.Button13.PerformClick()
+        Assert.Equal({"#FF0000", "255", "255", "ffff0000", "Red", "Color [A=255, R=255, G=0, B=0]", "ff0000"},
+                     {form.Label93.Text, form.Label94.Text, form.Label95.Text, form.Label96.Text,
+                      form.Label97.Text, form.Label98.Text, form.Label99.Text})
+    End Sub
+
+    <Fact>
+    Public Sub ColourWithNoWebNameLeavesItBlank()
+        form.Button6.PerformClick()
+        form.Button8.PerformClick()
+        form.Button13.PerformClick()
+        Assert.Equal({"#FF8000", "", "ff8000"}, {form.Label93.Text, form.Label97.Text, form.Label99.Text})
+    End Sub
 End Class
