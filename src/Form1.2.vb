@@ -581,6 +581,7 @@ Partial Public Class Form1
         VScrollBar3.Value = 255 - B
     End Sub
 
+
     ''' <summary>
     ''' Rebuilds from H1, I and SI. m is the mean of the three channels and low the smallest, so
     ''' that SI = 1 - low / m as toHSI computes it. The three add up to 3m, which with the middle
