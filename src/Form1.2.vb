@@ -592,13 +592,15 @@ Partial Public Class Form1
 
         Dim m As Double
         Dim low As Double
+        Dim f As Double
         m = 255 * I / 100
         low = m * (100 - SI) / 100
+        f = part()
 
         If SI = 0 Then
             place(m, m)
         Else
-            place((3 * m - (2 - part()) * low) / (1 + part()), low)
+            place((3 * m - (2 - f) * low) / (1 + f), low)
         End If
     End Sub
 
