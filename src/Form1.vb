@@ -263,6 +263,9 @@ Partial Public Class Form1
 
         End If
 
+        p.Dispose()
+        gr.Dispose()
+        PictureBox10.Image?.Dispose()
         PictureBox10.Image = bm
     End Sub
 End Class
