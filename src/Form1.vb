@@ -210,56 +210,54 @@ Partial Public Class Form1
 
     Public Sub ring()
 
-        Dim X, Y As Integer
+        Dim centreX, centreY As Integer
         Dim gr As Graphics
-        Dim i As Integer
+        Dim diameter As Integer
         Dim p As Pen
-        Dim vec As Integer
+        Dim vecX As Integer
         Dim vecY As Integer
 
         ' The centre sits at (75, 75), the middle of the 150x150 bitmap, and every arc, line and
         ' marker is placed relative to it.
-        X = 75
-        Y = 75
-        vec = 2
-        vecY = 2
+        centreX = 75
+        centreY = 75
 
         ' The wheel's bounding box starts at (2, 2) and is 146 wide. With a 4-pixel pen, half the
         ' stroke falls outside the box, so the ring reaches exactly from 0 to 150 and is not
         ' clipped.
-        i = 146 ' ด้าน-2
+        diameter = 146
         Dim bm As Bitmap
         bm = New Bitmap(150, 150)
         gr = Graphics.FromImage(bm)
 
         ' GDI+ measures arc angles clockwise from the positive x axis. The seven sweeps add up to
         ' 30 + 5×60 + 30 = 360, and red is split into two pieces so that it is centred on 0°.
-        gr.DrawArc(New Pen(Color.Red, 4), 2, 2, i, i, 0, 30)
-        gr.DrawArc(New Pen(Color.Magenta, 4), 2, 2, i, i, 30, 60)
-        gr.DrawArc(New Pen(Color.Blue, 4), 2, 2, i, i, 90, 60)
-        gr.DrawArc(New Pen(Color.Cyan, 4), 2, 2, i, i, 150, 60)
-        gr.DrawArc(New Pen(Color.Green, 4), 2, 2, i, i, 210, 60)
-        gr.DrawArc(New Pen(Color.Yellow, 4), 2, 2, i, i, 270, 60)
-        gr.DrawArc(New Pen(Color.Red, 4), 2, 2, i, i, 330, 30)
+        gr.DrawArc(New Pen(Color.Red, 4), 2, 2, diameter, diameter, 0, 30)
+        gr.DrawArc(New Pen(Color.Magenta, 4), 2, 2, diameter, diameter, 30, 60)
+        gr.DrawArc(New Pen(Color.Blue, 4), 2, 2, diameter, diameter, 90, 60)
+        gr.DrawArc(New Pen(Color.Cyan, 4), 2, 2, diameter, diameter, 150, 60)
+        gr.DrawArc(New Pen(Color.Green, 4), 2, 2, diameter, diameter, 210, 60)
+        gr.DrawArc(New Pen(Color.Yellow, 4), 2, 2, diameter, diameter, 270, 60)
+        gr.DrawArc(New Pen(Color.Red, 4), 2, 2, diameter, diameter, 330, 30)
 
         p = New Pen(Color.Gray, 2)
         p.DashStyle = Drawing2D.DashStyle.Dash
 
         ' The dashed line runs from the right edge to the centre and marks the 0° direction.
-        gr.DrawLine(p, X + X, Y, X, Y)
+        gr.DrawLine(p, centreX + centreX, centreY, centreX, centreY)
         ' An H1 of exactly 360 draws a grey disc of radius 10 at the centre instead of a needle.
         If H1 = 360 Then
-            gr.FillEllipse(Brushes.Gray, X - 10, Y - 10, 20, 20)
+            gr.FillEllipse(Brushes.Gray, centreX - 10, centreY - 10, 20, 20)
 
         Else
-            ' CInt rounds halves to the nearest even number. For H1 = 60, vec = CInt(37.5) = 38
+            ' CInt rounds halves to the nearest even number. For H1 = 60, vecX = CInt(37.5) = 38
             ' and vecY = CInt(64.95) = 65.
-            vec = CInt(75 * Math.Cos((Math.PI * H1) / 180))
+            vecX = CInt(75 * Math.Cos((Math.PI * H1) / 180))
             vecY = CInt(75 * Math.Sin((Math.PI * H1) / 180))
             ' Screen Y grows downward, so subtracting vecY turns the needle counter-clockwise as
             ' H1 increases. For example, H1 = 90 gives the end point (75, 0). The needle is 75
             ' long, so it reaches the bitmap edge, past the ring.
-            gr.DrawLine(New Pen(Color.Black, 4), X + vec, Y - vecY, X, Y)
+            gr.DrawLine(New Pen(Color.Black, 4), centreX + vecX, centreY - vecY, centreX, centreY)
 
         End If
 
