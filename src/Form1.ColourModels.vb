@@ -476,7 +476,6 @@ Partial Public Class Form1
     ''' </summary>
     Public Sub HSVn()
 
-        Dim s1 As Integer
         Dim s2 As Integer
         Dim n As Integer
         n = 255 * Vn / 100
@@ -491,33 +490,27 @@ Partial Public Class Form1
                 Case 0 To 60
                     R = s2
                     B = n
-                    s1 = ((H1 / 60) * (s2 - n)) + n
-                    G = s1
+                    G = ((H1 / 60) * (s2 - n)) + n
                 Case 60 To 120
                     G = s2
                     B = n
-                    s1 = ((120 - H1) / 60) * (s2 - n) + n
-                    R = s1
+                    R = ((120 - H1) / 60) * (s2 - n) + n
                 Case 120 To 180
                     G = s2
                     R = n
-                    s1 = ((H1 - 120) / 60) * (s2 - n) + n
-                    B = s1
+                    B = ((H1 - 120) / 60) * (s2 - n) + n
                 Case 180 To 240
                     B = s2
                     R = n
-                    s1 = ((240 - H1) / 60) * (s2 - n) + n
-                    G = s1
+                    G = ((240 - H1) / 60) * (s2 - n) + n
                 Case 240 To 300
                     B = s2
                     G = n
-                    s1 = ((H1 - 240) / 60) * (s2 - n) + n
-                    R = s1
+                    R = ((H1 - 240) / 60) * (s2 - n) + n
                 Case 300 To 360
                     R = s2
                     G = n
-                    s1 = ((360 - H1) / 60) * (s2 - n) + n
-                    B = s1
+                    B = ((360 - H1) / 60) * (s2 - n) + n
             End Select
         End If
         VScrollBar1.Value = 255 - R
